@@ -1,0 +1,129 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives Form1 as a user does: shows it, clicks its controls and waits with the message loop
+''' running.
+''' </summary>
+Friend Module Ui
+
+    Public Const Section As String = "IntelliPowerBox"
+
+    ''' <summary>
+    ''' Raises Click (or MouseClick, for the tray icon) through the control's own protected
+    ''' handler, as a mouse click does.
+    ''' </summary>
+    Public Sub Click(target As Object)
+        Dim onClick = target.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(EventArgs)}, Nothing)
+        onClick.Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    Public Sub MouseClick(target As Object)
+        Dim handler = target.GetType().GetMethod("OnMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+        handler.Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' Runs the message loop until done() holds; False when timeoutMs passes first.
+    ''' </summary>
+    Public Function WaitFor(done As Func(Of Boolean), Optional timeoutMs As Integer = 15000) As Boolean
+        Dim watch = Diagnostics.Stopwatch.StartNew()
+        Do
+            Application.DoEvents()
+            If done() Then Return True
+            Threading.Thread.Sleep(20)
+        Loop While watch.ElapsedMilliseconds < timeoutMs
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' A new Form1, shown and loaded.
+    ''' </summary>
+    Public Function ShowForm() As Form1
+        Dim form As New Form1()
+        form.Show()
+        WaitFor(Function() form.Visible)
+        Return form
+    End Function
+
+    Public Sub CloseForm(form As Form1)
+        form.Close()
+        form.Dispose()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Forgets every setting that the program saved, so a test starts as on a new machine.
+    ''' </summary>
+    Public Sub ForgetSettings()
+        Try
+            DeleteSetting("Pegasus", Section)
+        Catch
+        End Try
+    End Sub
+
+End Module
+
+''' <summary>
+''' Answers every message box that opens while it lives, as a user pressing Yes or OK, and keeps
+''' their texts in Messages.
+''' </summary>
+Friend Class Dialogs
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Private WithEvents timer As New Timer With {.Interval = 100}
+
+    Public Sub New()
+        timer.Start()
+    End Sub
+
+    Private Sub Answer(sender As Object, e As EventArgs) Handles timer.Tick
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
+            SyncLock Messages
+                Messages.Add(CStr(box.GetType().GetField("msgbox_text", flags).GetValue(box)))
+            End SyncLock
+            box.GetType().GetMethod("YesClick", flags).Invoke(box, {box, EventArgs.Empty})
+        Next
+    End Sub
+
+    Public Function Saw(text As String) As Boolean
+        SyncLock Messages
+            Return Messages.Any(Function(m) m.Contains(text))
+        End SyncLock
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Dispose()
+    End Sub
+
+End Class
+
+''' <summary>
+''' The device stand-in served on ./COM&lt;n&gt; in the working directory, where SerialPort looks.
+''' </summary>
+Friend Class Device
+    Implements IDisposable
+
+    Public ReadOnly Port As String
+    Private ReadOnly server As Process
+
+    Public Sub New(port As String, Optional options As String = "")
+        Me.Port = port
+        Dim root = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(root, "stubs"))
+            root = Path.GetDirectoryName(root.TrimEnd("/"c))
+        Loop
+        Dim start As New ProcessStartInfo("bash", $"""{Path.Combine(root, "stubs", "Device", "run")}"" {port} {options}") With {.UseShellExecute = False, .WorkingDirectory = Environment.CurrentDirectory}
+        server = Process.Start(start)
+        If Not WaitFor(Function() File.Exists(port), 60000) Then Throw New TimeoutException("device stand-in did not start")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Process.Start("kill", "-TERM " & server.Id).WaitForExit()
+        server.WaitForExit(10000)
+    End Sub
+
+End Class
