@@ -602,14 +602,12 @@ Public Partial Class Form1
 
     Private Sub SaveNamesBtn_Click(sender As Object, e As EventArgs) Handles SaveNamesBtn.Click
         Try
-            ' These keys differ only in case from those read in Form1_Load. The registry treats
-            ' key names case-insensitively, so they are the same values.
-            SaveSetting("Pegasus", "IntelliPowerBox", "output1", Out1Name.Text)
-            SaveSetting("Pegasus", "IntelliPowerBox", "output2", Out2Name.Text)
-            SaveSetting("Pegasus", "IntelliPowerBox", "output3", Out3Name.Text)
-            SaveSetting("Pegasus", "IntelliPowerBox", "output4", Out4Name.Text)
-            SaveSetting("Pegasus", "IntelliPowerBox", "dewAname", DewAName.Text)
-            SaveSetting("Pegasus", "IntelliPowerBox", "dewBname", DewBName.Text)
+            SaveSetting("Pegasus", "IntelliPowerBox", "Output1", Out1Name.Text)
+            SaveSetting("Pegasus", "IntelliPowerBox", "Output2", Out2Name.Text)
+            SaveSetting("Pegasus", "IntelliPowerBox", "Output3", Out3Name.Text)
+            SaveSetting("Pegasus", "IntelliPowerBox", "Output4", Out4Name.Text)
+            SaveSetting("Pegasus", "IntelliPowerBox", "DewAName", DewAName.Text)
+            SaveSetting("Pegasus", "IntelliPowerBox", "DewBName", DewBName.Text)
 
             Out1Label.Text = Out1Name.Text
             Out2Label.Text = Out2Name.Text

@@ -115,7 +115,7 @@ Partial Public Class Form1
         FlatTrackbar.Value = FlatNum.Value
     End Sub
 
-    Private Sub LogInButton3_Click_1(sender As Object, e As EventArgs)
+    Private Sub LogInButton3_Click_1(sender As Object, e As EventArgs) Handles LogInButton3.Click
 
         Try
             ' The folder must exist before ExportDatasetToCsv opens its writers. CreateDirectory
@@ -158,7 +158,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick
         ' Restores the window and hides the tray icon, so the window and the icon are never shown
         ' at the same time.
         Me.Visible = True
@@ -282,7 +282,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub LogInButton4_Click(sender As Object, e As EventArgs)
+    Private Sub LogInButton4_Click(sender As Object, e As EventArgs) Handles LogInButton4.Click
         Try
 
             ' SaveSetting stores each value as a string in the current user's VB program settings

@@ -8,9 +8,10 @@ Public Class StartTests
     <Fact>
     Public Sub StartShowsMainFormWithDefaults()
         ForgetSettings()
-        Dim app As New My.MyApplication()
-        app.GetType().GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
-        Dim form = Assert.IsType(Of Form1)(app.MainForm)
+        Dim app As New Global.UPB.My.MyApplication()
+        Dim hidden = BindingFlags.Instance Or BindingFlags.NonPublic
+        app.GetType().GetMethod("OnCreateMainForm", hidden).Invoke(app, Nothing)
+        Dim form = Assert.IsType(Of Form1)(app.GetType().GetProperty("MainForm", hidden).GetValue(app))
         form.Show()
         Try
             Assert.Equal({"Output 1", "Output 2", "Output 3", "Output 4", "Dew A", "Dew B"},
