@@ -373,6 +373,7 @@ Public Partial Class Form1
         Catch
             MsgBox("Cannot communicate with the device", vbCritical, "Intelli Powerbox")
             SerialPort1.Close()
+            BTComboBox.Enabled = True
         End Try
     End Sub
     ''' <summary>

@@ -19,6 +19,13 @@ Friend Module Ui
         onClick.Invoke(target, {EventArgs.Empty})
     End Sub
 
+    Public Sub Type(target As Control, keys As String)
+        Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each key In keys
+            onKeyPress.Invoke(target, {New KeyPressEventArgs(key)})
+        Next
+    End Sub
+
     Public Sub MouseClick(target As Object)
         Dim handler = target.GetType().GetMethod("OnMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic)
         handler.Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
@@ -109,9 +116,11 @@ Friend Class Device
 
     Public ReadOnly Port As String
     Private ReadOnly server As Process
+    Private ReadOnly logPath As String = Path.GetTempFileName()
 
     Public Sub New(port As String, Optional options As String = "")
         Me.Port = port
+        options &= $" --log ""{logPath}"""
         Dim root = AppDomain.CurrentDomain.BaseDirectory
         Do Until Directory.Exists(Path.Combine(root, "stubs"))
             root = Path.GetDirectoryName(root.TrimEnd("/"c))
@@ -121,9 +130,41 @@ Friend Class Device
         If Not WaitFor(Function() File.Exists(port), 60000) Then Throw New TimeoutException("device stand-in did not start")
     End Sub
 
+    ''' <summary>
+    ''' The exchanges so far, each as "&gt; command" and "&lt; reply" lines.
+    ''' </summary>
+    Public Function Log() As String
+        Using reader As New StreamReader(New FileStream(logPath, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
+    Public Function Received(command As String) As Boolean
+        Return Log().Contains("> " & command & vbLf)
+    End Function
+
+    ''' <summary>
+    ''' The output states (four 0/1 characters) of the last "A" reply.
+    ''' </summary>
+    Public Function Outputs() As String
+        Dim last = Log().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Last(Function(l) l.StartsWith("< OK:"))
+        Return last.Split(":"c)(7)
+    End Function
+
+    ''' <summary>
+    ''' Picks this port in the form's port list, as a user does, and presses Connect.
+    ''' </summary>
+    Public Sub Connect(form As Form1)
+        Click(form.BTComboBox)
+        form.BTComboBox.SelectedItem = form.BTComboBox.Items.Cast(Of Object).First(Function(i) i.ToString().Contains("(" & Port & ")"))
+        Click(form.ConnectButton)
+        If Not WaitFor(Function() form.ConnectButton.Text = "Disconnect") Then Throw New TimeoutException("no first reply")
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Process.Start("kill", "-TERM " & server.Id).WaitForExit()
         server.WaitForExit(10000)
+        File.Delete(logPath)
     End Sub
 
 End Class
