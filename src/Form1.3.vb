@@ -160,9 +160,16 @@ Partial Public Class Form1
 
     Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick
         ' Restores the window and hides the tray icon, so the window and the icon are never shown
-        ' at the same time.
-        Me.Visible = True
+        ' at the same time. The window leaves Minimized before it shows, or showing it still
+        ' minimised would raise Resize and hide it again; under Mono the window manager makes
+        ' that change a moment later, so wait for it (at most a second).
         Me.WindowState = FormWindowState.Normal
+        For wait = 1 To 100
+            If Me.WindowState <> FormWindowState.Minimized Then Exit For
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+        Me.Visible = True
         NotifyIcon1.Visible = False
     End Sub
 
