@@ -28,7 +28,7 @@ Public Class ChartTests
     <Fact>
     Public Sub ExportWritesThePlottedPoints()
         Dim form = ShowForm()
-        Dim folder = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "Pegasus Astro", "IPB")
+        Dim export As DirectoryInfo = Nothing
         Try
             Using device As New Device("COM63", "--volts 13.1"), dialogs As New Dialogs()
                 device.Connect(form)
@@ -36,8 +36,9 @@ Public Class ChartTests
                 Click(form.ConnectButton)
                 Click(form.LogInButton3)
                 Assert.True(dialogs.Saw("Data exported to:"))
+                ' The message names the folder with the program's backslashes.
+                export = New DirectoryInfo(dialogs.Messages.Last().Substring("Data exported to:".Length).Replace("\"c, "/"c))
             End Using
-            Dim export = New DirectoryInfo(folder).GetDirectories().OrderBy(Function(d) d.LastWriteTime).Last()
             Dim lines = File.ReadAllLines(Path.Combine(export.FullName, "voltage.csv")).Where(Function(l) l <> "").ToArray()
             Assert.Equal(form.ChartVolt.Series("Series1").Points.Count, lines.Length)
             Assert.Matches("^\d\d:\d\d:\d\d;13[.,]1$", lines(0))

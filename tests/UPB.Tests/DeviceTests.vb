@@ -25,7 +25,7 @@ Public Class DeviceTests
         Try
             Using device As New Device("COM41", "--outputs 1010 --firmware 2.5"), dialogs As New Dialogs()
                 device.Connect(form)
-                Assert.Equal("Serial Port (COM41)", GetSetting("Pegasus", Section, "serialport"))
+                Assert.Equal("Serial Port (COM41)", SavedSetting("serialport"))
                 Assert.Equal("Connected", form.StatusBar1.Text)
                 Assert.Equal(Color.Green, form.ConnectButton.BaseColour)
                 Assert.Equal({LogInOnOffSwitch.Toggles.Toggled, LogInOnOffSwitch.Toggles.NotToggled, LogInOnOffSwitch.Toggles.Toggled, LogInOnOffSwitch.Toggles.NotToggled},

@@ -8,7 +8,7 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Ui
 
-    Public Const Section As String = "IntelliPowerBox"
+    Private Const ProgramSettings As String = "Software\VB and VBA Program Settings"
 
     ''' <summary>
     ''' Raises Click (or MouseClick, for the tray icon) through the control's own protected
@@ -61,14 +61,27 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Forgets every setting that the program saved, so a test starts as on a new machine.
+    ''' Forgets the settings that SaveSetting keeps for the user who runs the tests, so a test
+    ''' starts as on a new machine.
     ''' </summary>
     Public Sub ForgetSettings()
-        Try
-            DeleteSetting("Pegasus", Section)
-        Catch
-        End Try
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(ProgramSettings, False)
     End Sub
+
+    ''' <summary>
+    ''' A value that the program saved with SaveSetting, under whatever program and section names.
+    ''' </summary>
+    Public Function SavedSetting(name As String) As String
+        Using settings = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(ProgramSettings)
+            For Each program In settings.GetSubKeyNames()
+                For Each section In settings.OpenSubKey(program).GetSubKeyNames()
+                    Dim value = settings.OpenSubKey(program & "\" & section).GetValue(name)
+                    If value IsNot Nothing Then Return CStr(value)
+                Next
+            Next
+        End Using
+        Return Nothing
+    End Function
 
 End Module
 
