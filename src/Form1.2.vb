@@ -35,8 +35,8 @@ Public Partial Class Form1
             tx_failed = tx_failed + 1
             txfail_label.Text = tx_failed
             sem.Release()
-            ' notCon counts failures since the last OK poll reply; disconnect only tears down when
-            ' it is exactly 3.
+            ' notCon counts failures since the port was opened or the last OK poll reply; disconnect
+            ' only tears down when it is exactly 3.
             notCon = (notCon + 1)
 
             disconnect()
@@ -365,6 +365,7 @@ Public Partial Class Form1
                     SerialPort1.Open()
                     Thread.Sleep(200)
                     JustConnected = True
+                    notCon = 0
                     isConnected = True
                     t_poll()
 

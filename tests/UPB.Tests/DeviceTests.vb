@@ -54,6 +54,15 @@ Public Class DeviceTests
                 form.BTComboBox.Items.Clear()
                 Click(form.ConnectButton)
                 Assert.True(dialogs.Saw("Disconnected from device"))
+                dialogs.Messages.Clear()
+                ' A port whose device never answers: three failed exchanges end the connection.
+                Using silent As New Device("COM48", "--silent-after 0")
+                    Click(form.BTComboBox)
+                    form.BTComboBox.SelectedIndex = 0
+                    Click(form.ConnectButton)
+                    Assert.True(WaitFor(Function() dialogs.Saw("Disconnected from device")))
+                End Using
+                form.BTComboBox.Items.Clear()
                 form.BTComboBox.Items.Add("Serial Port (COM49)")
                 form.BTComboBox.SelectedIndex = 0
                 Click(form.ConnectButton)
