@@ -100,7 +100,13 @@ Friend Class Dialogs
     End Sub
 
     Private Sub Answer(sender As Object, e As EventArgs) Handles timer.Tick
-        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+        Dim boxes As List(Of Form)
+        Try
+            boxes = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+        Catch ex As InvalidOperationException
+            Return ' a box opened on the poll thread meanwhile: look again at the next tick
+        End Try
+        For Each box In boxes
             Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
             SyncLock Messages
                 Messages.Add(CStr(box.GetType().GetField("msgbox_text", flags).GetValue(box)))
