@@ -54,6 +54,23 @@ Friend Module Ui
         Return form
     End Function
 
+    ''' <summary>
+    ''' Shows a Form1, connects it as a user does to a device stand-in on port and runs test with
+    ''' the message boxes answered; then closes the form and forgets the settings.
+    ''' </summary>
+    Public Sub WithConnectedForm(port As String, options As String, test As Action(Of Form1, Device, Dialogs))
+        Dim form = ShowForm()
+        Try
+            Using device As New Device(port, options), dialogs As New Dialogs()
+                device.Connect(form)
+                test(form, device, dialogs)
+            End Using
+        Finally
+            CloseForm(form)
+            ForgetSettings()
+        End Try
+    End Sub
+
     Public Sub CloseForm(form As Form1)
         form.Close()
         form.Dispose()
