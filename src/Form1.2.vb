@@ -340,7 +340,6 @@ Public Partial Class Form1
             txtboxRH.Text = ""
             txtboxVoltage.Text = ""
             txtboxTemp.Text = ""
-            sem.Release()
             SerialPort1.Close()
 
 

@@ -36,6 +36,8 @@ Public Class DeviceTests
             Assert.Equal("Not connected", form.StatusBar1.Text)
             Assert.False(form.SerialPort1.IsOpen)
             Assert.True(form.BTComboBox.Enabled)
+            ' One exchange at a time still, so a new connection's replies do not mix.
+            Assert.Equal(1, Form1.sem.CurrentCount)
         End Sub)
     End Sub
 
@@ -162,6 +164,7 @@ Public Class DeviceTests
                 Assert.True(WaitFor(Function() dialogs.Saw("Disconnected from device")))
                 Assert.Equal("Not connected", form.StatusBar1.Text)
                 Assert.False(form.SerialPort1.IsOpen)
+                Assert.Equal(1, Form1.sem.CurrentCount)
             End Using
         Finally
             CloseForm(form)
