@@ -139,11 +139,6 @@ Public Class LogInOnOffSwitch
         MyBase.OnClick(e)
     End Sub
 
-    Protected Overrides Sub OnEnabledChanged(e As EventArgs)
-        MyBase.OnEnabledChanged(e)
-        Invalidate()
-    End Sub
-
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         Dim g = e.Graphics
         g.Clear(BaseColour)
@@ -220,11 +215,6 @@ Public Class LogInTrackBar
     Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
         MyBase.OnMouseMove(e)
         If e.Button = MouseButtons.Left Then SetFromX(e.X)
-    End Sub
-
-    Protected Overrides Sub OnEnabledChanged(e As EventArgs)
-        MyBase.OnEnabledChanged(e)
-        Invalidate()
     End Sub
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
@@ -322,11 +312,6 @@ Public Class LogInNumeric
             Value = _value \ 10
         End If
         MyBase.OnKeyPress(e)
-    End Sub
-
-    Protected Overrides Sub OnEnabledChanged(e As EventArgs)
-        MyBase.OnEnabledChanged(e)
-        Invalidate()
     End Sub
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)

@@ -13,8 +13,9 @@ Public Class ChartTests
             Assert.Equal(70, form.ChartRH.Series("Series1").Points(0).YValues(0), 3)
             ' B and G are still asked after a point is plotted.
             Dim gpsTime = form.GPSdatetime.Text
-            Dim requests = Text.RegularExpressions.Regex.Matches(device.Log(), "> G\n").Count
-            Assert.True(WaitFor(Function() Text.RegularExpressions.Regex.Matches(device.Log(), "> G\n").Count > requests + 1 AndAlso form.GPSdatetime.Text <> gpsTime))
+            Dim gpsRequests = Function() Text.RegularExpressions.Regex.Matches(device.Log(), "> G\n").Count
+            Dim before = gpsRequests()
+            Assert.True(WaitFor(Function() gpsRequests() > before + 1 AndAlso form.GPSdatetime.Text <> gpsTime))
         End Sub)
     End Sub
 
