@@ -307,7 +307,8 @@ Partial Public Class Form1
 
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-
+        ' Hides the tray icon, so that a system tray does not keep it and the process ends.
+        NotifyIcon1.Visible = False
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -9,8 +9,8 @@ Public Class Box
     ' GPS position as given on the command line; Nothing means no lock.
     Public Gps As String() = Nothing
     Public Satellites As Integer = 8
-    Public OutputLoad As Double = 1.0   ' amps drawn by each output that is on
-    Public HeaterLoad As Double = 3.0   ' amps drawn by a heater at level 255
+    Private Const OutputLoad As Double = 1.0   ' amps drawn by each output that is on
+    Private Const HeaterLoad As Double = 3.0   ' amps drawn by a heater at level 255
     Public Firmware As String = "1.3"
     Public Outputs(3) As Boolean
     Public HeaterA As Integer
@@ -76,8 +76,6 @@ Public Class Box
                 Return "1|" & DateTime.UtcNow.ToString("H:m:s|d/M/yyyy", Inv) & "|" & String.Join("|", Gps) & "|" & Satellites.ToString(Inv)
             Case "V"
                 Return Firmware
-            Case "H"
-                Return command
         End Select
 
         ' Setting commands: a letter, a colon and a whole number.

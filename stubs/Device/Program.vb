@@ -4,11 +4,11 @@
 Module Program
     Private Const Usage As String =
         "usage: Device.exe [--volts 12.2] [--temp 10.0] [--humidity 55] [--no-sensor]" & vbLf &
-        "                  [--gps LAT,LON,ALT] [--sats 8] [--load 1.0] [--heater-load 3.0]" & vbLf &
-        "                  [--outputs 0000] [--firmware 1.3] [--silent-after N] [--log FILE]"
+        "                  [--gps LAT,LON,ALT] [--sats 8] [--outputs 0000]" & vbLf &
+        "                  [--firmware 1.3] [--silent-after N] [--log FILE]"
 
-    Private ReadOnly ValueOptions As String() = {"--volts", "--temp", "--humidity", "--sats", "--load",
-        "--heater-load", "--firmware", "--silent-after", "--log", "--gps", "--outputs"}
+    Private ReadOnly ValueOptions As String() = {"--volts", "--temp", "--humidity", "--sats",
+        "--firmware", "--silent-after", "--log", "--gps", "--outputs"}
 
     Function Main(args As String()) As Integer
         Dim box As New Box()
@@ -32,8 +32,6 @@ Module Program
                     Case "--temp" : box.Temperature = Double.Parse(v, inv)
                     Case "--humidity" : box.Humidity = Double.Parse(v, inv)
                     Case "--sats" : box.Satellites = Integer.Parse(v, inv)
-                    Case "--load" : box.OutputLoad = Double.Parse(v, inv)
-                    Case "--heater-load" : box.HeaterLoad = Double.Parse(v, inv)
                     Case "--firmware" : box.Firmware = v
                     Case "--silent-after" : silentAfter = Integer.Parse(v, inv)
                     Case "--log" : logFile = New StreamWriter(v, True) With {.AutoFlush = True, .NewLine = vbLf}
@@ -77,11 +75,14 @@ Module Program
                 If silentAfter < 0 OrElse answered < silentAfter Then
                     reply = box.Answer(command)
                     answered += 1
+                End If
+                ' The log line goes out before the reply, so a reader that has the reply finds it.
+                If logFile IsNot Nothing Then logFile.WriteLine("> " & command & vbLf & "< " & If(reply, "(no reply)"))
+                If reply IsNot Nothing Then
                     Dim bytes As Byte() = Text.Encoding.ASCII.GetBytes(reply & vbLf)
                     output.Write(bytes, 0, bytes.Length)
                     output.Flush()
                 End If
-                If logFile IsNot Nothing Then logFile.WriteLine("> " & command & vbLf & "< " & If(reply, "(no reply)"))
             Next
         Loop
     End Function

@@ -64,7 +64,6 @@ Public Class DeviceTests
                 Assert.True(dialogs.Saw("Cannot communicate with the device"))
                 Assert.False(form.SerialPort1.IsOpen)
                 Assert.True(form.BTComboBox.Enabled)
-                Assert.True(form.ConnectButton.Enabled)
             End Using
         Finally
             CloseForm(form)

@@ -64,6 +64,11 @@ Public Class SettingsTests
             Assert.True(WaitFor(Function() form.Visible))
             Assert.Equal(FormWindowState.Normal, form.WindowState)
             Assert.False(form.NotifyIcon1.Visible)
+            ' Closing hides the icon, or a system tray keeps the process running.
+            form.WindowState = FormWindowState.Minimized
+            Assert.True(WaitFor(Function() form.NotifyIcon1.Visible))
+            form.Close()
+            Assert.False(form.NotifyIcon1.Visible)
         Finally
             CloseForm(form)
         End Try
