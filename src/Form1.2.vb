@@ -552,7 +552,11 @@ Public Partial Class Form1
                     ' Takes the text between the first "(" and the next ")", so the example gives
                     ' "COM3".
                     StatusBar1.Tag = text.Substring(ix + 1, text.IndexOf(")", ix + 1) - ix - 1)
-                Catch : End Try
+                Catch
+                    ' No ")" after it: the handler below reports the port as invalid, rather than
+                    ' connecting to the port parsed last time.
+                    Throw
+                End Try
                 BTComboBox.Enabled = False
                 connect_to_powerbox()
 
