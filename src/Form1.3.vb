@@ -71,7 +71,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Writes one CSV file per chart into the folder named by the current minute. StreamWriter does
+    ''' Writes one CSV file per chart into the folder named by the export's minute. StreamWriter does
     ''' not create folders, so that folder must already exist; LogInButton3_Click_1 creates it
     ''' first. The writer is opened outside the Try, so a path error goes to the caller.
     ''' </summary>
@@ -80,7 +80,7 @@ Partial Public Class Form1
         Dim dr As DataRow
         Dim sb As StringBuilder = New StringBuilder()
         Dim bFirstColumn As Boolean = True
-        Dim writer As New StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + DateTime.Now.ToString("yyyy_MM_dd_HH_mm") + "\" + chart_type + ".csv")
+        Dim writer As New StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + export_time.ToString("yyyy_MM_dd_HH_mm") + "\" + chart_type + ".csv")
         sb.Clear()
         Try
             For Each dt In MyDataSet.Tables
@@ -116,12 +116,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LogInButton3_Click_1(sender As Object, e As EventArgs) Handles LogInButton3.Click
+        export_time = DateTime.Now
 
         Try
             ' The folder must exist before ExportDatasetToCsv opens its writers. CreateDirectory
             ' also builds missing parent folders. Its errors are swallowed, so a failure shows up
             ' later when the CSV files are written.
-            My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + DateTime.Now.ToString("yyyy_MM_dd_HH_mm"))
+            My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + export_time.ToString("yyyy_MM_dd_HH_mm"))
         Catch ex As System.Exception
         End Try
 
@@ -137,15 +138,15 @@ Partial Public Class Form1
             ExportDatasetToCsv(MyDataSet3, "temperature")
             ExportDatasetToCsv(MyDataSet4, "humidity")
 
-            Me.ChartVolt.SaveImage(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + DateTime.Now.ToString("yyyy_MM_dd_HH_mm") + "\voltage.png", System.Drawing.Imaging.ImageFormat.Png)
-            Me.ChartCurr.SaveImage(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + DateTime.Now.ToString("yyyy_MM_dd_HH_mm") + "\current.png", System.Drawing.Imaging.ImageFormat.Png)
-            Me.ChartTemp.SaveImage(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + DateTime.Now.ToString("yyyy_MM_dd_HH_mm") + "\temperature.png", System.Drawing.Imaging.ImageFormat.Png)
-            Me.ChartRH.SaveImage(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + DateTime.Now.ToString("yyyy_MM_dd_HH_mm") + "\humidity.png", System.Drawing.Imaging.ImageFormat.Png)
+            Me.ChartVolt.SaveImage(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + export_time.ToString("yyyy_MM_dd_HH_mm") + "\voltage.png", System.Drawing.Imaging.ImageFormat.Png)
+            Me.ChartCurr.SaveImage(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + export_time.ToString("yyyy_MM_dd_HH_mm") + "\current.png", System.Drawing.Imaging.ImageFormat.Png)
+            Me.ChartTemp.SaveImage(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + export_time.ToString("yyyy_MM_dd_HH_mm") + "\temperature.png", System.Drawing.Imaging.ImageFormat.Png)
+            Me.ChartRH.SaveImage(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + export_time.ToString("yyyy_MM_dd_HH_mm") + "\humidity.png", System.Drawing.Imaging.ImageFormat.Png)
         Catch
             MsgBox("Error in exporting graph data", vbExclamation)
 
         End Try
-        MsgBox("Data exported to:" + My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + DateTime.Now.ToString("yyyy_MM_dd_HH_mm"), MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
+        MsgBox("Data exported to:" + My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Pegasus Astro\IPB\" + export_time.ToString("yyyy_MM_dd_HH_mm"), MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
 
     End Sub
     Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize

@@ -24,6 +24,8 @@ Partial Public Class Form1
     ''' </summary>
     Dim rx_count As Int64
     Dim tx_failed As Int64
+    'Start of the export in progress: its folder and files are all named by this minute.
+    Dim export_time As DateTime
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
