@@ -82,12 +82,17 @@ Partial Public Class Form1
                 ' The raw Name value is added as an object, so the displayed text is whatever the
                 ' device reports as its name.
                 BTComboBox.Items.Add(m("Name"))
+                m.Dispose()
             Next
 
         Catch err As ManagementException
             ' The message box is modal, so the handler does not return until the user closes it.
             MessageBox.Show("An error occurred while querying for ports: " + err.Message)
 
+        Finally
+            ' Frees the WMI handles now rather than at finalization, as the click repeats.
+            If queryCollection IsNot Nothing Then queryCollection.Dispose()
+            If searcher IsNot Nothing Then searcher.Dispose()
         End Try
 
 

@@ -9,6 +9,7 @@ Imports System.Text.RegularExpressions
 Namespace System.Management
 
     Public Class ManagementObjectSearcher
+        Inherits ComponentModel.Component
         Private Const O_RDWR As Integer = 2, O_NOCTTY As Integer = &H100, O_NONBLOCK As Integer = &H800
 
         Private Declare Function open Lib "libc" (path As String, flags As Integer) As Integer
@@ -45,13 +46,18 @@ Namespace System.Management
 
     Public Class ManagementObjectCollection
         Inherits Collections.ObjectModel.ReadOnlyCollection(Of ManagementObject)
+        Implements IDisposable
 
         Friend Sub New(items As IList(Of ManagementObject))
             MyBase.New(items)
         End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose ' the list holds no handles
+        End Sub
     End Class
 
     Public Class ManagementObject
+        Inherits ComponentModel.Component
         Private ReadOnly name As String
 
         Friend Sub New(name As String)
