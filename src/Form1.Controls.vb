@@ -66,13 +66,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ConnectStripButton.Click
+    Private Sub ConnectStripButton_Click(sender As Object, e As EventArgs) Handles ConnectStripButton.Click
         ConnectButton_Click(sender, e)
     End Sub
 
     ''' <summary>
     ''' Writes one CSV file per chart into the folder named by the export's minute. StreamWriter does
-    ''' not create folders, so that folder must already exist; LogInButton3_Click_1 creates it
+    ''' not create folders, so that folder must already exist; LogInButton3_Click creates it
     ''' first. The writer is opened outside the Try, so a path error goes to the caller.
     ''' </summary>
     Private Sub ExportDatasetToCsv(MyDataSet As DataSet, chart_type As String)
@@ -115,7 +115,7 @@ Partial Public Class Form1
         FlatTrackbar.Value = FlatNum.Value
     End Sub
 
-    Private Sub LogInButton3_Click_1(sender As Object, e As EventArgs) Handles LogInButton3.Click
+    Private Sub LogInButton3_Click(sender As Object, e As EventArgs) Handles LogInButton3.Click
         export_time = DateTime.Now
 
         Try

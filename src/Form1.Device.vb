@@ -500,7 +500,7 @@ Public Partial Class Form1
         End Try
     End Sub
 
-    Private Sub OnOffSwitch4_Click1(sender As Object, e As EventArgs) Handles OnOffSwitch4.Click
+    Private Sub OnOffSwitch4_Click(sender As Object, e As EventArgs) Handles OnOffSwitch4.Click
         Try
             If OnOffSwitch4.Toggled = LogInOnOffSwitch.Toggles.NotToggled Then
                 CommandString("Z:0")
@@ -517,7 +517,7 @@ Public Partial Class Form1
 
     End Sub
 
-    Private Sub LogInButton1_Click(sender As Object, e As EventArgs) Handles DewFullBtn.Click
+    Private Sub DewFullBtn_Click(sender As Object, e As EventArgs) Handles DewFullBtn.Click
         Try
             DewTrackBar1.Value = 255
             DewTrackBar2.Value = 255
@@ -529,7 +529,7 @@ Public Partial Class Form1
         Catch : End Try
     End Sub
 
-    Private Sub LogInButton2_Click(sender As Object, e As EventArgs) Handles DewOffBtn.Click
+    Private Sub DewOffBtn_Click(sender As Object, e As EventArgs) Handles DewOffBtn.Click
         Try
             DewTrackBar1.Value = 0
             DewTrackBar2.Value = 0
@@ -625,7 +625,7 @@ Public Partial Class Form1
         End Try
     End Sub
 
-    Private Sub LogInCheckBox1_CheckedChanged(ByVal sender As System.Object) Handles LockControlsChk.CheckedChanged
+    Private Sub LockControlsChk_CheckedChanged(ByVal sender As System.Object) Handles LockControlsChk.CheckedChanged
         ' Locks only the four output switches; the dew controls stay usable.
         If LockControlsChk.Checked Then
             OnOffSwitch1.Enabled = False
@@ -654,7 +654,7 @@ Public Partial Class Form1
         DewTrackBar2.Value = DewNum2.Value
     End Sub
 
-    Private Sub LogInButton6_Click(sender As Object, e As EventArgs) Handles OutputStartupSet.Click
+    Private Sub OutputStartupSet_Click(sender As Object, e As EventArgs) Handles OutputStartupSet.Click
         Try
             If OutputStartupCombo.SelectedItem = "ON" Then
                 ' E sets whether the outputs start on (1) or off (0) when the device powers up.
