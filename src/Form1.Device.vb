@@ -37,7 +37,7 @@ Public Partial Class Form1
             sem.Release()
             ' notCon counts failures since the port was opened or the last OK poll reply; disconnect
             ' only tears down when it is exactly 3.
-            notCon = (notCon + 1)
+            notCon = notCon + 1
 
             disconnect()
         End Try
@@ -79,7 +79,7 @@ Public Partial Class Form1
                                                  ' It clears the counters, copies the output states
                                                  ' from the device, reads the firmware and enables
                                                  ' the controls.
-                                                 If coll(0).ToString.Contains("OK") And JustConnected Then
+                                                 If coll(0).Contains("OK") And JustConnected Then
                                                      tx_count = 0
                                                      rx_count = 0
                                                      tx_failed = 0
@@ -90,7 +90,7 @@ Public Partial Class Form1
                                                      Dim driverArr() As Char
                                                      ' Characters 0 to 3 are outputs 1 to 4, and "1"
                                                      ' means on.
-                                                     driverArr = coll(7).ToString
+                                                     driverArr = coll(7)
                                                      If driverArr(0) = "1" Then
                                                          OnOffSwitch1.Toggled = LogInOnOffSwitch.Toggles.Toggled
                                                      Else
@@ -138,21 +138,21 @@ Public Partial Class Form1
 
                                                  End If
 
-                                                 If coll(0).ToString.Contains("OK") Then
+                                                 If coll(0).Contains("OK") Then
                                                      ' Any OK reply resets the failure count, so only
                                                      ' failures with no OK reply between them lead to a
                                                      ' disconnect.
                                                      notCon = 0
                                                      StatusBar1.Text = "Connected"
                                                      StatusBar1.RectangleColor = Color.Green
-                                                     txtboxVoltage.Text = coll(1).ToString & "V"
-                                                     txtboxCurrent.Text = coll(2).ToString & "A"
-                                                     progressPower.Value = coll(3).ToString
+                                                     txtboxVoltage.Text = coll(1) & "V"
+                                                     txtboxCurrent.Text = coll(2) & "A"
+                                                     progressPower.Value = coll(3)
                                                      ' The device sends "nan" for a missing sensor
                                                      ' reading. A missing temperature shows the sensor
                                                      ' warning.
-                                                     If coll(5).ToString <> "nan" Then
-                                                         txtboxTemp.Text = coll(5).ToString & ChrW(176) & "C"
+                                                     If coll(5) <> "nan" Then
+                                                         txtboxTemp.Text = coll(5) & ChrW(176) & "C"
                                                          WarnBox.Visible = False
                                                      Else
                                                          txtboxTemp.Text = "-"
@@ -163,9 +163,9 @@ Public Partial Class Form1
 
                                                      ' A missing humidity blanks both humidity and dew
                                                      ' point, since the dew point depends on it.
-                                                     If coll(4).ToString <> "nan" Then
-                                                         txtboxRH.Text = coll(4).ToString & "%"
-                                                         txtboxDP.Text = coll(6).ToString & ChrW(176) & "C"
+                                                     If coll(4) <> "nan" Then
+                                                         txtboxRH.Text = coll(4) & "%"
+                                                         txtboxDP.Text = coll(6) & ChrW(176) & "C"
                                                      Else
                                                          txtboxRH.Text = "-"
                                                          txtboxDP.Text = "-"
@@ -175,24 +175,24 @@ Public Partial Class Form1
                                                          ' HumBox shows above 80 %. A reading that Int16
                                                          ' cannot parse, such as "nan", goes to the empty
                                                          ' Catch and leaves HumBox as it was.
-                                                         If Convert.ToInt16(coll(4).ToString, numberformat) > 80 Then HumBox.Visible = True Else HumBox.Visible = False
+                                                         If Convert.ToInt16(coll(4), numberformat) > 80 Then HumBox.Visible = True Else HumBox.Visible = False
                                                      Catch : End Try
                                                      Try
                                                          ' Flags voltage outside 11 to 13.9 V. The limits
                                                          ' themselves are not flagged, e.g. 13.9 stays
                                                          ' hidden.
-                                                         If Convert.ToDouble(coll(1).ToString, numberformat) > 13.9 Or Convert.ToDouble(coll(1).ToString, numberformat) < 11 Then voltBox.Visible = True Else voltBox.Visible = False
+                                                         If Convert.ToDouble(coll(1), numberformat) > 13.9 Or Convert.ToDouble(coll(1), numberformat) < 11 Then voltBox.Visible = True Else voltBox.Visible = False
                                                      Catch : End Try
                                                      taskbar_suminfo.Text = "Voltage:" & txtboxVoltage.Text & " |  Current:" & txtboxCurrent.Text & " |  Temperature:" & txtboxTemp.Text & " |  Humidity:" & txtboxRH.Text
                                                      ' One chart point per ten OK replies. After
                                                      ' plotting, graph_count goes to 0 and then 1, so
                                                      ' nine more replies pass before the next point.
                                                      If graph_count >= 10 Then
-                                                         ChartVolt.Series("Series1").Points.AddXY(DateTime.Now.ToString("HH:mm:ss"), coll(1).ToString)
-                                                         ChartCurr.Series("Series1").Points.AddXY(DateTime.Now.ToString("HH:mm:ss"), coll(2).ToString)
-                                                         ChartTemp.Series("Series1").Points.AddXY(DateTime.Now.ToString("HH:mm:ss"), coll(5).ToString)
-                                                         ChartTemp.Series("Series2").Points.AddXY(DateTime.Now.ToString("HH:mm"), coll(6).ToString)
-                                                         ChartRH.Series("Series1").Points.AddXY(DateTime.Now.ToString("HH:mm:ss"), coll(4).ToString)
+                                                         ChartVolt.Series("Series1").Points.AddXY(DateTime.Now.ToString("HH:mm:ss"), coll(1))
+                                                         ChartCurr.Series("Series1").Points.AddXY(DateTime.Now.ToString("HH:mm:ss"), coll(2))
+                                                         ChartTemp.Series("Series1").Points.AddXY(DateTime.Now.ToString("HH:mm:ss"), coll(5))
+                                                         ChartTemp.Series("Series2").Points.AddXY(DateTime.Now.ToString("HH:mm"), coll(6))
+                                                         ChartRH.Series("Series1").Points.AddXY(DateTime.Now.ToString("HH:mm:ss"), coll(4))
                                                          graph_count = 0
                                                      End If
                                                      graph_count = graph_count + 1
@@ -202,9 +202,9 @@ Public Partial Class Form1
                                                      ' "B" reply fields: average current, amp hours, watt
                                                      ' hours. On failure the labels keep their old text.
                                                      Dim coll2() As String = CommandString("B").Split(":")
-                                                     label_avgcurrent.Text = "Avg Current: " & coll2(0).ToString
-                                                     label_aph.Text = "Amps per hour: " & coll2(1).ToString
-                                                     label_wph.Text = "Watts per hour: " & coll2(2).ToString
+                                                     label_avgcurrent.Text = "Avg Current: " & coll2(0)
+                                                     label_aph.Text = "Amps per hour: " & coll2(1)
+                                                     label_wph.Text = "Watts per hour: " & coll2(2)
                                                  Catch ex As Exception
 
                                                  End Try
@@ -216,7 +216,7 @@ Public Partial Class Form1
                                                      ' The string is compared to 1 as a number.
                                                      ' Non-numeric text throws and shows the no-lock text
                                                      ' in the Catch.
-                                                     If collGPS(0).ToString = 1 Then
+                                                     If collGPS(0) = 1 Then
                                                          GPSstatuslabel.ForeColor = Color.LightGreen
                                                          GPSstatuslabel.Text = "LOCKED"
                                                      Else
@@ -229,12 +229,12 @@ Public Partial Class Form1
                                                      ' It is parsed with the invariant culture and shown
                                                      ' in the Windows local time zone. A parse failure
                                                      ' lands in the Catch even after "LOCKED" was set.
-                                                     Dim WINtimeZoneFromUTC As DateTime = DateTime.ParseExact(collGPS(2).ToString & " " & collGPS(1).ToString, "d/M/yyyy H:m:s", Globalization.DateTimeFormatInfo.InvariantInfo)
+                                                     Dim WINtimeZoneFromUTC As DateTime = DateTime.ParseExact(collGPS(2) & " " & collGPS(1), "d/M/yyyy H:m:s", Globalization.DateTimeFormatInfo.InvariantInfo)
                                                      GPSdatetime.Text = WINtimeZone.ToLocalTime(WINtimeZoneFromUTC)
 
-                                                     GPScords.Text = collGPS(3).ToString & "  " & collGPS(4).ToString
-                                                     GPSalt.Text = collGPS(5).ToString
-                                                     GPSsat.Text = collGPS(6).ToString
+                                                     GPScords.Text = collGPS(3) & "  " & collGPS(4)
+                                                     GPSalt.Text = collGPS(5)
+                                                     GPSsat.Text = collGPS(6)
                                                  Catch ex As Exception
                                                      GPScords.Text = "NO GPS LOCK"
                                                      GPSsat.Text = "0"
@@ -250,7 +250,7 @@ Public Partial Class Form1
                                                          ' waits a full cycle.
                                                          autodew_count = 0
                                                          ' ### PORT A
-                                                         Dim humc1 As Integer = coll(4).ToString
+                                                         Dim humc1 As Integer = coll(4)
                                                          ' The first matching band wins. With the defaults
                                                          ' 60/75/90: below 60 gives 0, 60 to 74 gives 128, 75
                                                          ' to 89 gives 200, and 90 to 100 gives the top
@@ -405,7 +405,7 @@ Public Partial Class Form1
         autodew_count = 999
         ' Initialize all of the text displayed on the About Box.
         LabelProductName.Text = My.Application.Info.ProductName
-        LabelVersion.Text = String.Format(("Version {0}"), My.Application.Info.Version.ToString)
+        LabelVersion.Text = String.Format("Version {0}", My.Application.Info.Version.ToString)
         LabelCopyright.Text = My.Application.Info.Copyright
         TextBoxDescription.Text = My.Application.Info.Description
         ' The saved port is added as an item so it can be selected before any port list is filled.
@@ -544,7 +544,7 @@ Public Partial Class Form1
         Try
             ' Connects only when the text holds a port in parentheses, e.g. "USB Serial Port
             ' (COM3)". Any other text, or an existing connection, takes the disconnect path.
-            If BTComboBox.Text.ToString.Contains("(COM") And isConnected = False Then
+            If BTComboBox.Text.Contains("(COM") And isConnected = False Then
                 SaveSetting("Pegasus", "IntelliPowerBox", "serialport", BTComboBox.Text)
                 Try
                     Dim text As String = BTComboBox.Text
