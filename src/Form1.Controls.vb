@@ -18,9 +18,8 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
 
     Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
-        ' A CheckState of 0 is Unchecked, so each click flips TopMost and the button state
-        ' together.
-        If ToolStripButton6.CheckState = 0 Then
+        ' Each click flips TopMost and the button state together.
+        If ToolStripButton6.CheckState = CheckState.Unchecked Then
             Me.TopMost = True
             ToolStripButton6.CheckState = CheckState.Checked
         Else
@@ -30,7 +29,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
-        If ToolStripButton5.CheckState = 0 Then
+        If ToolStripButton5.CheckState = CheckState.Unchecked Then
             ' A value of 0.7 makes the window 70% opaque while the button is checked.
             Me.Opacity = 0.7
             ToolStripButton5.CheckState = CheckState.Checked
@@ -260,9 +259,9 @@ Partial Public Class Form1
 
     Private Sub DewNum1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DewNum1.KeyPress
         Try
-            ' Enter (character 13) commits the typed value. The device command is then sent from
+            ' Enter commits the typed value. The device command is then sent from
             ' DewTrackBar1_ValueChanged, not from here.
-            If e.KeyChar = Chr(13) Then
+            If e.KeyChar = ControlChars.Cr Then
                 DewTrackBar1.Value = DewNum1.Value
             End If
 
@@ -272,7 +271,7 @@ Partial Public Class Form1
     Private Sub DewNum2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DewNum2.KeyPress
         Try
             ' Enter commits the value; DewTrackBar2_ValueChanged sends the command.
-            If e.KeyChar = Chr(13) Then
+            If e.KeyChar = ControlChars.Cr Then
                 DewTrackBar2.Value = DewNum2.Value
             End If
 
@@ -282,7 +281,7 @@ Partial Public Class Form1
     Private Sub FlatNum_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FlatNum.KeyPress
         Try
             ' Enter commits the value; FlatTrackbar_ValueChanged sends the command.
-            If e.KeyChar = Chr(13) Then
+            If e.KeyChar = ControlChars.Cr Then
                 FlatTrackbar.Value = FlatNum.Value
             End If
 
