@@ -229,8 +229,8 @@ Public Partial Class Form1
                                                      ' It is parsed with the invariant culture and shown
                                                      ' in the Windows local time zone. A parse failure
                                                      ' lands in the Catch even after "LOCKED" was set.
-                                                     Dim WINtimeZoneFromUTC As DateTime = DateTime.ParseExact(collGPS(2) & " " & collGPS(1), "d/M/yyyy H:m:s", Globalization.DateTimeFormatInfo.InvariantInfo)
-                                                     GPSdatetime.Text = WINtimeZone.ToLocalTime(WINtimeZoneFromUTC)
+                                                     Dim gpsTimeUtc As DateTime = DateTime.ParseExact(collGPS(2) & " " & collGPS(1), "d/M/yyyy H:m:s", Globalization.DateTimeFormatInfo.InvariantInfo)
+                                                     GPSdatetime.Text = WINtimeZone.ToLocalTime(gpsTimeUtc)
 
                                                      GPScords.Text = collGPS(3) & "  " & collGPS(4)
                                                      GPSalt.Text = collGPS(5)
@@ -250,13 +250,13 @@ Public Partial Class Form1
                                                          ' waits a full cycle.
                                                          autodew_count = 0
                                                          ' ### PORT A
-                                                         Dim humc1 As Integer = coll(4)
+                                                         Dim humidity As Integer = coll(4)
                                                          ' The first matching band wins. With the defaults
                                                          ' 60/75/90: below 60 gives 0, 60 to 74 gives 128, 75
                                                          ' to 89 gives 200, and 90 to 100 gives the top
                                                          ' level. A humidity outside 0 to 100 matches no band
                                                          ' and sends nothing.
-                                                         Select Case humc1
+                                                         Select Case humidity
                                                              Case 0 To dewA_level1.Value - 1
                                                                  DewTrackBar1.Value = 0
                                                                  Me.CommandString("L:0")
@@ -273,7 +273,7 @@ Public Partial Class Form1
                                                                  CommandString("L:254")
                                                          End Select
                                                          ' ### PORT B-----------------
-                                                         Select Case humc1
+                                                         Select Case humidity
                                                              Case 0 To dewB_level1.Value - 1
                                                                  DewTrackBar2.Value = 0
                                                                  Me.CommandString("M:0")
