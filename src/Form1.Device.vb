@@ -42,8 +42,7 @@ Public Partial Class Form1
             disconnect()
         End Try
 
-        ' The function returns String, so this gives "0".
-        Return 0
+        Return "0"
     End Function
 
 
